@@ -26,6 +26,29 @@ Module Common
    End Sub
 
    ''' <summary>
+   ''' Reads back what SaveConfig wrote, in the same order; with no file the defaults stand.
+   ''' </summary>
+   Public Sub SysInit()
+      '## 读取软件配置
+      Dim product As String = ""
+      Dim lang As Integer
+      Dim FNum As Integer = FreeFile()
+      Try
+         FileOpen(FNum, Application.StartupPath & "\Config.dat", OpenMode.Input)
+         Input(FNum, product)
+         Input(FNum, lang)
+         LanguageSoft = lang
+         Input(FNum, ComPort)
+         Input(FNum, LogoDisplay)
+         Input(FNum, OperatePW(0, 0))
+         Input(FNum, OperatePW(0, 1))
+         Input(FNum, OperatePW(1, 0))
+      Catch ex As Exception
+      End Try
+      FileClose(FNum)
+   End Sub
+
+   ''' <summary>
    ''' Numbers 1 to 100 map to Fun01Name from index 8, 101 and up from index 56. Example: 1 gives 8,
    ''' 101 gives 56.
    ''' </summary>

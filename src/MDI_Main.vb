@@ -166,7 +166,8 @@ Partial Public Class MDI_Main
 		Me.Text = ModuleName
 		But_title.Text = e.Node.Text
 		fr.AutoScroll = True
-		fr.AutoSize = True
+		' AutoSize stays off: under Mono a maximized MDI page that also sizes itself to its content
+		' resizes without end.
 		fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
 		fr.MdiParent = Me
 		' Without a control box the page can be left only by choosing another tree node.
