@@ -1,12 +1,20 @@
 #!/usr/bin/env bash
-# Builds and starts HGM6500 under mono, on this X display or on Xvfb where there is none.
+# Builds and starts HGM6500 under mono, talking to the controller stand-in (stubs/controller.sh)
+# on /dev/ttyUSB0, on this X display or on Xvfb :88 where there is none.
 set -u
 cd "$(dirname "$0")"
-dotnet build src/HGM6500.vbproj -nologo -v q || exit 1
+dotnet build src/HGM6500.vbproj -nologo -v q >/dev/null || exit 1
+preload=$(stubs/controller.sh) || exit 1
+out=src/bin/Debug/net48
+# A first start points the program's port setting at the stand-in; later starts keep Config.dat.
+[ -f "$out/Config.dat" ] || printf '"HGM6500",0,"/dev/ttyUSB0",#TRUE#\r\n' > "$out/Config.dat"
 export MONO_IOMAP=all
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :88 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   export DISPLAY=:88
   sleep 1
 fi
-cd src/bin/Debug/net48 && exec mono HGM6500.exe
+cd "$out" && env "$preload" mono HGM6500.exe
+status=$?
+cd - >/dev/null && stubs/controller.sh stop
+exit $status
