@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Builds and starts HGM6500 under mono, talking to the controller stand-in (stubs/controller.sh)
-# on /dev/ttyUSB0, on this X display or on Xvfb :88 where there is none.
+# on /dev/ttyUSB0, on this X display or on Xvfb (:88, or the next free one) where there is none.
 set -u
 cd "$(dirname "$0")"
 dotnet build src/HGM6500.vbproj -nologo -v q >/dev/null || exit 1
@@ -10,9 +10,12 @@ out=src/bin/Debug/net48
 [ -f "$out/Config.dat" ] || printf '"HGM6500",0,"/dev/ttyUSB0",#TRUE#\r\n' > "$out/Config.dat"
 export MONO_IOMAP=all
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :88 -screen 0 1280x1024x24 >/dev/null 2>&1 &
-  export DISPLAY=:88
-  sleep 1
+  n=88
+  while [ -e /tmp/.X$n-lock ]; do n=$((n + 1)); done
+  Xvfb :$n -screen 0 1280x1024x24 >/dev/null 2>&1 &
+  export DISPLAY=:$n
+  echo "Xvfb display :$n"
+  for _ in $(seq 50); do [ -e /tmp/.X11-unix/X$n ] && break; sleep 0.1; done
 fi
 cd "$out" && env "$preload" mono HGM6500.exe
 status=$?

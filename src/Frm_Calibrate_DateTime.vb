@@ -73,7 +73,7 @@ Public Class Frm_Calibrate_DateTime
         JZDataBuf(6) = "&h" & DateTimePicker1.Value.DayOfWeek
 
         ' Module address in the upper 16 bits, low 16 bits zero.
-        ComCmd.WriteJZData = (ModAddr << 16) + &H0
+        ComCmd.WriteJZData = (CUInt(ModAddr) << 16) + &H0
 
     End Sub
 
@@ -87,7 +87,7 @@ Public Class Frm_Calibrate_DateTime
         JZDataBuf(5) = "&h" & Now.Second.ToString()
         JZDataBuf(6) = "&h" & Now.DayOfWeek
 
-        ComCmd.WriteJZData = (ModAddr << 16) + &H0
+        ComCmd.WriteJZData = (CUInt(ModAddr) << 16) + &H0
 
     End Sub
 

@@ -473,24 +473,25 @@ Public Class Frm_Calibrate_Load
     End Sub
 
     ''' <summary>
-    ''' Each Set button fills JZDataBuf and then places its own code in WriteJZData.
+    ''' Each Set button fills JZDataBuf and then places its own code in WriteJZData: the register
+    ''' of its sync entry, 1514-1519, where step 10 reads it back.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         JZDataBuf = New UInt16(0) {}
         JZDataBuf(0) = HScrollBar6.Value
-        ComCmd.WriteJZData = &H5DD
+        ComCmd.WriteJZData = &H5ED
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         JZDataBuf = New UInt16(0) {}
         JZDataBuf(0) = ComboBox1.SelectedIndex
-        ComCmd.WriteJZData = &H5DF
+        ComCmd.WriteJZData = &H5EF
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         JZDataBuf = New UInt16(0) {}
         JZDataBuf(0) = Cuint16(CShort(HScrollBar8.Value))
-        ComCmd.WriteJZData = &H5DC
+        ComCmd.WriteJZData = &H5EC
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -506,7 +507,7 @@ Public Class Frm_Calibrate_Load
             ' stores in IndataConfigSync(14).
             JZDataBuf(1) = H7Value * 1000
         End If
-        ComCmd.WriteJZData = &H5DA
+        ComCmd.WriteJZData = &H5EA
     End Sub
     ''' <summary>
     ''' Order matters. SelectedIndex is set before HScrollBar8 because the mode change sets

@@ -39,9 +39,54 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     Private RValue As ReadValue
     Private RXishu As ReadXishu
 
+    Private Sub Frm_Calibrate_VoltCurrent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Linguister()
+        ' Sized here, filled from the calibration block by Timer1 while the page is open.
+        ReDim RXishu.PF(3)
+        ReDim RXishu.SensorR(2)
+        ReDim RXishu.SensorD(4)
+        Timer1.Enabled = True
+        ComCmd.ReadJZData = True
+    End Sub
+
+    Private Sub Frm_Calibrate_VoltCurrent_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Timer1.Enabled = False
+        ComCmd.ReadJZData = False
+    End Sub
+
+    Private Sub Linguister()
+        If LanguageSoft = Language.China Then
+            GroupBox4.Text = "系数"
+            For Each b As Button In {Button18, Button17, Button16, Button15, Button19, Button26, Button11, Button10}
+                b.Text = "设置"
+            Next
+            Button24.Text = "全部设置"
+            Button27.Text = "全部设置"
+            Button31.Text = "复位"
+            Button32.Text = "复位"
+            Button33.Text = "复位"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' RXishu holds what the buttons write, read back from JZSJData (registers 2000 on): PF from
+    ''' 2016-2019 (2028-2031 when ACSystem is 1), SensorR from 2020, 2022, 2024, SensorD(3) and (4)
+    ''' from 2026 and 2027.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        For i = 0 To 3
+            RXishu.PF(i) = JZSJData(IIf(ACSystem = 1, 28, 16) + i)
+        Next
+        For i = 0 To 2
+            RXishu.SensorR(i) = JZSJData(20 + 2 * i)
+        Next
+        RXishu.SensorD(3) = JZSJData(26)
+        RXishu.SensorD(4) = JZSJData(27)
+    End Sub
+
 #Region "Adjust"
 
-    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
         ' JZDataBuf is shared by every button and is resized before each fill, so only the values
         ' for this write are sent.
         ReDim JZDataBuf(0)
@@ -59,7 +104,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             ComCmd.WriteJZData = 2018
         End If
     End Sub
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         ReDim JZDataBuf(0)
         JZDataBuf(0) = RXishu.PF(3) - 1
         If JZDataBuf(0) < 600 Or JZDataBuf(0) > 1400 Then
@@ -72,7 +117,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End If
     End Sub
 
-    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         ReDim JZDataBuf(0)
         JZDataBuf(0) = RXishu.PF(2) + 1
         If JZDataBuf(0) < 600 Or JZDataBuf(0) > 1400 Then
@@ -85,7 +130,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             ComCmd.WriteJZData = 2018
         End If
     End Sub
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         ReDim JZDataBuf(0)
         JZDataBuf(0) = RXishu.PF(3) + 1
         If JZDataBuf(0) < 600 Or JZDataBuf(0) > 1400 Then
@@ -98,7 +143,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End If
     End Sub
 
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         ' Resets all four PF corrections to 960, which lies inside the 600..1400 range the step
         ' buttons enforce.
         ReDim JZDataBuf(3)
@@ -113,7 +158,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End If
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         ReDim JZDataBuf(0)
         ' Offset = entered value × 10 − reading + stored correction. Example: 25.0 entered,
         ' reading 245, correction 3 gives 250 − 245 + 3 = 8. Convert.ToInt16 rounds halves to even
@@ -127,7 +172,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 2020
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         ReDim JZDataBuf(0)
         JZDataBuf(0) = Cuint16(Convert.ToInt16(CDec(NumericUpDown17.Value) * 10 - Cint16(RValue.SensorR(1)) + Cint16(RXishu.SensorR(1))))
         If Cint16(JZDataBuf(0)) < -300 Or Cint16(JZDataBuf(0)) > 300 Then
@@ -137,7 +182,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 2022
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         ReDim JZDataBuf(0)
         JZDataBuf(0) = Cuint16(Convert.ToInt16(CDec(NumericUpDown16.Value) * 10 - Cint16(RValue.SensorR(2)) + Cint16(RXishu.SensorR(2))))
         If Cint16(JZDataBuf(0)) < -300 Or Cint16(JZDataBuf(0)) > 300 Then
@@ -147,7 +192,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 2024
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         ReDim JZDataBuf(0)
         ' Factor = entered × 10 × stored factor / reading. Example: 50.0 entered, factor 1000,
         ' reading 500 gives 1000. Abs(reading − 1) + 1 is at least 1, so it never divides by zero;
@@ -162,7 +207,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 2026
     End Sub
 
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         ReDim JZDataBuf(0)
         JZDataBuf(0) = Convert.ToUInt16(CDec(NumericUpDown19.Value) * 10 * CDec(RXishu.SensorD(4)) / CDec(Math.Abs(RValue.SensorD(4) - 1) + 1))
 
@@ -173,7 +218,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 2027
     End Sub
 
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         ' Position i lines up with single-item code 2020 + i. Slots 1, 3 and 5 belong to codes
         ' 2021, 2023 and 2025 and are filled with &HFFFF here.
         ReDim JZDataBuf(7)
@@ -195,7 +240,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ' The write code is set only after the buffer is filled and checked.
         ComCmd.WriteJZData = 2020
     End Sub
-    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         ' Uses the same eight-slot layout as Button24, with zero offsets and factors of 1000.
         ' These defaults are not range-checked.
         ReDim JZDataBuf(7)
@@ -210,7 +255,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 2020
     End Sub
 
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         ReDim JZDataBuf(0)
         ' The entry is scaled by 10 and must land in 800..1200. Example: 100.0 gives 1000.
         JZDataBuf(0) = Convert.ToUInt16(CDec(NumericUpDown20.Value) * 10)
@@ -221,7 +266,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 2021
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         ReDim JZDataBuf(0)
         JZDataBuf(0) = Convert.ToUInt16(CDec(NumericUpDown11.Value) * 10)
         If JZDataBuf(0) < 800 Or JZDataBuf(0) > 1200 Then
@@ -231,7 +276,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 2023
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         ReDim JZDataBuf(0)
         JZDataBuf(0) = Convert.ToUInt16(CDec(NumericUpDown10.Value) * 10)
         If JZDataBuf(0) < 800 Or JZDataBuf(0) > 1200 Then
@@ -242,7 +287,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
 
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         ' Position i lines up with code 2021 + i. Slots 1 and 3 belong to codes 2022 and 2024 and
         ' are filled with &HFFFF.
         ReDim JZDataBuf(4)
@@ -258,7 +303,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End If
         ComCmd.WriteJZData = 2021
     End Sub
-    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         ReDim JZDataBuf(4)
         JZDataBuf(0) = 1000
         JZDataBuf(1) = &HFFFF

@@ -201,6 +201,8 @@ Loop_1:
         If MsgBox(Info(info_Text.确认将配置写入模块_非专业人员请勿操作), MsgBoxStyle.Critical + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, Info(info_Text.警告)) = MsgBoxResult.Ok Then
             ComCmd.RModeConfig = True
             ComCmd.WConfig = True
+            ' WriteConfig stops at once while the tag is not 1 (Cancel sets it to 0).
+            ButCancelSet.Tag = 1
         End If
     End Sub
 

@@ -1,13 +1,6 @@
 Imports System.IO
 
 Public Class PasswordTest
-    Private Shared Sub Enter(ByVal password As String)
-        Ui.Answer("InPW", Sub(f)
-                              CType(f, InPW).TextBox1.Text = password
-                              CType(f, InPW).OK_Button.PerformClick()
-                          End Sub)
-    End Sub
-
     <Fact>
     Public Sub InPWGivesEachStoredPasswordItsLevelAndRefusesOthers()
         Program.Start()

@@ -146,7 +146,7 @@ Module Controller
 
     ''' <summary>Registers 0-6 set year (four BCD digits), month, day, hour, minute, second, weekday.</summary>
     Sub SetClockField(ByVal field As Integer, ByVal bcd As UShort)
-        Dim v = CInt(Val("&H" & Hex(bcd)))
+        Dim v = CInt(Val(Hex(bcd)))
         Dim t = Now + ClockOffset
         Try
             Select Case field
