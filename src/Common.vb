@@ -556,7 +556,8 @@ ReadWrite_Err:
       Dim TN() As TreeNode
       TN = MDI_Main.Tree_Main.Nodes.Find(Key, True)
       If TN.Length > 0 Then
-         MDI_Main.Tree_Main.Nodes.Remove(TN(0))
+         ' Node.Remove: Mono's Nodes.Remove finds only the collection's own children.
+         TN(0).Remove()
       End If
    End Sub
 
