@@ -24,11 +24,11 @@ Public Class DataAdjustTest
                    page.NumericUpDown20.Value = 95.5D
                    page.Button26.PerformClick()
                    Assert.True(Ui.WaitFor(Function() ComCmd.WriteJZData = 0 And JZSJData(21) = 955))
-                   Ui.Seen.Clear()
+                   Dim before = Ui.Seen.Count
                    page.NumericUpDown20.Value = 50
                    page.Button26.PerformClick()
                    Assert.Equal(0UI, ComCmd.WriteJZData)
-                   Assert.True(Ui.WaitFor(Function() Ui.Seen.Any(Function(t) t.Contains(Info(info_Text.误差太大_不能写入)))))
+                   Assert.True(Ui.WaitFor(Function() Ui.Seen.Skip(before).Any(Function(t) t.Contains(Info(info_Text.误差太大_不能写入)))))
                    Assert.Equal(955US, Reg(2021))
                    Press(m, vbLf)
                    Press(m, ChrW(26))

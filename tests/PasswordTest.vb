@@ -7,12 +7,12 @@ Public Class PasswordTest
         Ui.Run(Sub()
                    For Each c In {(PwWrite, 2), (PwCal, 3), (PwBoth, 1), ("wrong", 0)}
                        OperatePower = 9
-                       Ui.Seen.Clear()
+                       Dim before = Ui.Seen.Count
                        Dim dlg As New InPW
                        Enter(c.Item1)
                        Assert.Equal(DialogResult.OK, dlg.ShowDialog())
                        Assert.Equal(CByte(c.Item2), OperatePower)
-                       Assert.Equal(c.Item2 = 0, Ui.Seen.Any(Function(t) t.Contains(Info(info_Text.输入密码错误))))
+                       Assert.Equal(c.Item2 = 0, Ui.Seen.Skip(before).Any(Function(t) t.Contains(Info(info_Text.输入密码错误))))
                    Next
                    Dim cancel As New InPW
                    Ui.Answer("InPW", Sub(f) CType(f, InPW).Cancel_Button.PerformClick())
