@@ -8,7 +8,8 @@ Public Class ControllerTest
         Ui.Run(Sub()
                    Dim m = Program.Main()
                    Assert.True(Ui.WaitFor(Function() m.ToolStripStatusLabel2.Text = Info(info_Text.已连接)))
-                   Assert.True(Ui.WaitFor(Function() Ui.Seen.Any(Function(t) t.Contains(Info(info_Text.通讯已连接是否读取配置)))))
+                   ' The prompt came at the first connection, in the language of that moment.
+                   Assert.True(Ui.WaitFor(Function() Ui.Seen.Any(Function(t) t.Contains(info_Text_C(info_Text.通讯已连接是否读取配置)) Or t.Contains(info_Text_E(info_Text.通讯已连接是否读取配置)))))
                    Dim pid = File.ReadAllLines(Path.Combine(Program.Folder, "../../../../stubs/bin/controller.pids"))(1)
                    Process.Start("kill", "-STOP " & pid).WaitForExit()
                    Try
