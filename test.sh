@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# Builds the program and its tests, starts the controller stand-in (stubs/controller.sh), then runs
+# Builds the program and its tests, starts the controller and printer stand-ins (stubs/), then runs
 # the tests under mono on an X display (Xvfb where there is none). Prints "N passed, N failed" and
 # exits non-zero when a test fails.
 set -u
@@ -7,6 +7,7 @@ cd "$(dirname "$0")"
 dotnet build tests/HGM6500.Tests.vbproj -nologo -v q -c Debug || exit 1
 out=tests/bin/Debug/net48
 preload=$(stubs/controller.sh) || exit 1
+stubs/printer.sh || exit 1
 export MONO_IOMAP=all
 if [ -z "${DISPLAY:-}" ]; then
   n=77

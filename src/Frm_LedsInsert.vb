@@ -232,8 +232,8 @@ Public Class Frm_LedsInsert
         FileClose(1)
     End Sub
     Private Sub Exit_Command_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Exit_Command.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 #Region "中英文语言设置"
     Sub FormsChinese()

@@ -41,6 +41,11 @@ Public Class ConfigPagesTest
                    Dim curve = Global.HGM6500.My.MyProject.Forms.Frm_curve
                    Assert.True(curve.Created)
                    Assert.Equal(Curve_Caption, curve.Text)
+                   ' While the curve window is open the page neither writes nor reads.
+                   ReadWriteFlag = False
+                   page.Enabled = False
+                   page.Enabled = True
+                   Assert.Equal(110US, IndataConfig(1))
                    curve.Close()
                    Open("模拟显示")
                    Assert.Equal(120US, IndataConfig(1))

@@ -74,6 +74,24 @@ Public Module Ui
                                  End Sub, True)
     End Sub
 
+    ''' <summary>Answers the next file dialog with the path, as a user types it and presses Save or Open.</summary>
+    Public Sub ChooseFile(ByVal path As String)
+        Answer("DialogForm", Sub(f)
+                                 NameBox(f).Text = path
+                                 Click(f, "Save")
+                                 Click(f, "Open")
+                             End Sub)
+    End Sub
+
+    Private Function NameBox(ByVal c As Control) As ComboBox
+        For Each child As Control In c.Controls
+            If child.GetType() Is GetType(ComboBox) AndAlso CType(child, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then Return CType(child, ComboBox)
+            Dim found = NameBox(child)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
     Public Function AllText(ByVal c As Control) As String
         ' Mono's message box draws its text from a private field rather than a label.
         Dim s = c.Text
