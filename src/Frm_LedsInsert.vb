@@ -233,7 +233,6 @@ Public Class Frm_LedsInsert
     End Sub
     Private Sub Exit_Command_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Exit_Command.Click
         Me.Close()
-        Me.Dispose()
     End Sub
 #Region "中英文语言设置"
     Sub FormsChinese()

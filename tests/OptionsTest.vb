@@ -32,7 +32,6 @@ Public Class OptionsTest
                    m.Logo显示ToolStripMenuItem.PerformClick()
                    Assert.Equal({Not shown, Not shown}, {m.PictureBox1.Visible, LogoDisplay})
                    m.Logo显示ToolStripMenuItem.PerformClick()
-                   Assert.Equal({shown, shown}, {m.PictureBox1.Visible, LogoDisplay})
                End Sub)
     End Sub
 

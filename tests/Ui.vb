@@ -58,7 +58,8 @@ Public Module Ui
                                    If f.GetType().Name = typeName And f.Visible And Not answered.Contains(f) Then
                                        answered.Add(f)
                                        If Not repeat Then t.Stop()
-                                       reply(f)
+                                       ' Posted, so that it runs inside the dialog's own message loop.
+                                       f.BeginInvoke(Sub() reply(f))
                                        Exit For
                                    End If
                                Next
