@@ -19,7 +19,7 @@ if [ -z "${DISPLAY:-}" ]; then
 fi
 # Mono's WinForms may crash or hang while finalizing forms at exit, after the summary: the
 # summary line decides, not the exit code, and the runner is stopped once it is printed.
-(cd "$out" && exec env "$preload" mono xunit.console.exe HGM6500.Tests.dll -noappdomain -noshadow) > "$out/xunit.log" 2>&1 &
+(cd "$out" && exec env "$preload" mono xunit.console.exe HGM6500.Tests.dll -noappdomain -noshadow -verbose) > "$out/xunit.log" 2>&1 &
 runner=$!
 for _ in $(seq 1800); do
   grep -q "Total: [0-9]*, Errors" "$out/xunit.log" && sleep 2 && break
