@@ -7,8 +7,6 @@ dotnet build src/HGM6500.vbproj -nologo -v q >/dev/null || exit 1
 preload=$(stubs/controller.sh) || exit 1
 stubs/printer.sh || echo "no printer stand-in: the LED insert print needs cups-daemon and cups-client"
 out=src/bin/Debug/net48
-# A first start points the program's port setting at the stand-in; later starts keep Config.dat.
-[ -f "$out/Config.dat" ] || printf '"HGM6500",0,"/dev/ttyUSB0",#TRUE#\r\n' > "$out/Config.dat"
 export MONO_IOMAP=all
 if [ -z "${DISPLAY:-}" ]; then
   n=88

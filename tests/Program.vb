@@ -1,12 +1,11 @@
-Imports System.IO
-
 ''' <summary>
-''' Starts the program once for all tests, as its own start does: Config.dat beside it, then the
-''' main form that My.Application would create.
+''' Starts the program once for all tests, as its own start does: the shipped Config.dat beside it
+''' (the stand-in's port and the passwords below), then the main form that My.Application would
+''' create.
 ''' </summary>
 Public Module Program
     Public ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
-    Public Const PwWrite As String = "pw-write", PwCal As String = "pw-cal", PwBoth As String = "pw-both"
+    Public Const PwWrite As String = "2222", PwCal As String = "3333", PwBoth As String = "1111"
     Private Started As Boolean
 
     Public Function Main() As MDI_Main
@@ -16,8 +15,6 @@ Public Module Program
     Public Sub Start()
         If Started Then Return
         Started = True
-        File.WriteAllText(Path.Combine(Folder, "Config.dat"),
-            """HGM6500"",0,""/dev/ttyUSB0"",#TRUE#,""" & PwWrite & """,""" & PwCal & """,""" & PwBoth & """" & vbCrLf)
         Ui.Run(Sub()
                    Ui.AnswerMessages("OK")
                    Main().Show()
