@@ -270,6 +270,8 @@ Module HGM6500
             Case 6
                 If Not ComCmd.RConfig Then Exit Sub
                 If ReadConfig() Then
+                    ' The message box toggles the page under Mono: it loads what was just read.
+                    ReadWriteFlag = True
                     MsgBox(Info(info_Text.读取配置完成), MsgBoxStyle.Information, Info(info_Text.提示))
                 End If
                 ReadWriteFlag = True
@@ -283,6 +285,7 @@ Module HGM6500
                 End If
                 fr.Enabled = False
                 fr.Enabled = True
+                ReadWriteFlag = False
                 ComCmd.RConfig = False
             Case 7
                 If Not ComCmd.WConfig Then Exit Sub

@@ -120,6 +120,7 @@ Loop_1:
         ReadWriteFlag = True
         fr.Enabled = False
         fr.Enabled = True
+        ReadWriteFlag = False
     End Sub
 
     Private Sub 新建NToolStripButton1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 新建NToolStripButton1.Click

@@ -235,6 +235,8 @@ Partial Public Class MDI_Main
 		' Turning the page off and on raises EnabledChanged on it after ReadWriteFlag changes.
 		fr.Enabled = False
 		fr.Enabled = True
+		' Back to storing: under Mono a modal box also toggles the page, and must keep its edits.
+		ReadWriteFlag = False
 
 		If IndataConfig(196) = 0 Then
 			' When byte 196 is 0, the Mains branch is removed if it sits at index 1. The removal

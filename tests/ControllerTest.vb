@@ -76,6 +76,27 @@ Public Class ControllerTest
     End Sub
 
     <Fact>
+    Public Sub AnOpenPageShowsWhatIsReadAndKeepsItsEditThroughTheWrite()
+        Program.Start()
+        Ui.Run(Sub()
+                   Dim m = Program.Main()
+                   Open("起动电池")
+                   Dim page = CType(fr, Frm_Engine_Bat)
+                   ' Under Mono the message boxes on the way toggle the page as well.
+                   SetReg(1041, 84)
+                   m.读取配置RToolStripMenuItem.PerformClick()
+                   Assert.True(Ui.WaitFor(Function() Not ComCmd.RConfig))
+                   Assert.Equal(84, page._Bat_VSet_0.Value)
+                   page._Bat_VSet_0.Value = 82
+                   Enter(PwWrite)
+                   m.写入配置WToolStripMenuItem.PerformClick()
+                   Assert.True(Ui.WaitFor(Function() Not ComCmd.WConfig And Not ComCmd.RModeConfig))
+                   Assert.Equal(82US, Reg(1041))
+                   Assert.Equal(82, page._Bat_VSet_0.Value)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnalogDisplayShowsTheLcdAndSendsKeys()
         Program.Start()
         Ui.Run(Sub()
