@@ -33,8 +33,9 @@ Public Class Frm模拟显示
         Dim CharIndex As Byte
 
         CharDispLeftUp = New Point(0, 0)
-        ' Each dot is 3x3 pixels on the 384x192 box: CInt(384/126)=3 and CInt(192/64)=3.
-        CharSize = New Size(CInt(LCD.Width / 126.0), CInt(LCD.Height / 64.0))
+        ' Each dot is 3x3 pixels on the 384x192 box: 384\126=3 and 192\64=3. Rounded down, so that
+        ' the 126x64 dots stay inside a larger box too.
+        CharSize = New Size(LCD.Width \ 126, LCD.Height \ 64)
 
         For CharIndex = 0 To 83
             My.Application.DoEvents()

@@ -108,6 +108,16 @@ Public Class ControllerTest
                    Assert.True(Ui.WaitFor(Function() lcd().Contains("MODE: AUTO") And BitState(156) And Not BitState(153)))
                    page.Button8.PerformClick()
                    Assert.True(Ui.WaitFor(Function() lcd().Contains("MODE: STOP") And BitState(153)))
+                   ' The 126 x 64 dots fill the LCD box to within a dot and stay inside it: drawn on
+                   ' a canvas twice its size, nothing lands beyond it.
+                   Dim canvas As New Drawing.Bitmap(page.LCD.Width * 2, page.LCD.Height * 2)
+                   page.G = Drawing.Graphics.FromImage(canvas)
+                   Ui.WaitFor(Function() False, 1500)
+                   page.G = page.LCD.CreateGraphics()
+                   Dim box = page.LCD.ClientSize
+                   Assert.NotEqual(0, CInt(canvas.GetPixel(box.Width - 127, box.Height - 65).A))
+                   Assert.Equal(0, CInt(canvas.GetPixel(box.Width, 0).A))
+                   Assert.Equal(0, CInt(canvas.GetPixel(0, box.Height).A))
                End Sub)
     End Sub
 
