@@ -331,6 +331,7 @@ openErr:
       Dim IsOK As Boolean
       Dim Pnt As Byte
       Dim ErrTimes As Byte = 3
+      Dim ByteNumReq As UInt16
 
       On Error GoTo ReadWrite_Err
 
@@ -345,6 +346,8 @@ openErr:
             DataNum = DataLeng
          End If
 
+         ErrTimes = 3
+         ByteNumReq = ByteNum
          Do While True
             IsOK = False
             If Com_Err Then GoTo ReadWrite_Err
@@ -428,7 +431,7 @@ openErr:
                Application.DoEvents()
             Loop
             Tmr_Rxd.Enabled = False
-            COM.Read(ReBytes, 0, ByteNum)
+            If COM.BytesToRead > 0 Then COM.Read(ReBytes, 0, ByteNum)
 
             COM.DiscardInBuffer()
             CRCH = &HFF
@@ -440,7 +443,7 @@ openErr:
             Next
             ' Grows InData to cover this block while Preserve keeps earlier blocks. Example: a
             ' second block of 120 words at SkipD 120 gives upper bound 239.
-            ReDim Preserve InData((DataPnt / 2 - 1) + SkipD)
+            ReDim Preserve InData(((DataPnt + 1) \ 2 - 1) + SkipD)
             If (ReBytes(ByteNum - 2) = CRCL) And (ReBytes(ByteNum - 1) = CRCH) Then
                For i = 0 To DataPnt - 1 Step 2
                   ' Each word is big-endian: high byte at Pnt, low byte after it.
@@ -452,10 +455,12 @@ openErr:
 
             If Not IsOK Then
                ErrTimes -= 1
+               ByteNum = ByteNumReq
                If ErrTimes > 0 Then Continue Do
             End If
             Exit Do
          Loop
+         If Not IsOK Then Exit Do
 
          ' Only functions other than 1, 5 and 6 move on to the next block; ByteNum is reset so the
          ' next reply length is recomputed.
@@ -741,7 +746,7 @@ ReadWrite_Err:
                            Exit For
                         End If
                      Else
-                        If (HSC(Cur).Value - (i + Cur)) >= HSC(i - 1).Value Then
+                        If (HSC(Cur).Value - (Cur - i)) >= HSC(i - 1).Value Then
                            For k = Cur - 1 To i Step -1
                               HSC(k).Value = HSC(Cur).Value - (Cur - k)
                            Next
