@@ -284,7 +284,11 @@ Public Class Frm_Calibrate_Load
                     H7Value = CInt(KVarPF / LinShiGua * 10000) / 10000
                 ElseIf (KVarPF / LinShiGua * 100 > 100) Then
                     If (LinShiGlys <> 0 And HScrollBar7.Value <> 100) Then
-                        HScrollBar8.Value = LinShiGua * HScrollBar7.Value * 1000 / (LinShiGlys * Math.Sqrt(1000000 - HScrollBar7.Value * HScrollBar7.Value))
+                        If HScrollBar8.Value < 0 Then
+                            HScrollBar8.Value = (-1) * CInt(LinShiGua * HScrollBar7.Value * 1000 / (LinShiGlys * Math.Sqrt(1000000 - HScrollBar7.Value * HScrollBar7.Value)))
+                        Else
+                            HScrollBar8.Value = LinShiGua * HScrollBar7.Value * 1000 / (LinShiGlys * Math.Sqrt(1000000 - HScrollBar7.Value * HScrollBar7.Value))
+                        End If
                     End If
                     If (KVarPF > LinShiGua) Then
                         Label22.Text = Format(HScrollBar7.Value / 1000, "0.00") + " lag(" + Format(LinShiGua, "0.0") + " kVar: 100.0%)"
@@ -371,7 +375,7 @@ Public Class Frm_Calibrate_Load
     ''' <summary>
     ''' Shared pf/kVAr update for mode 1. The first argument is the reactive rating that scales
     ''' HScrollBar7 and caps kVar, and the second scales HScrollBar8. The limits match
-    ''' HScrollBar7_ValueChanged, except that a negative HScrollBar8 keeps its sign when it is
+    ''' HScrollBar7_ValueChanged, and a negative HScrollBar8 keeps its sign when it is
     ''' pulled back.
     ''' </summary>
     Private Sub CommanSub(ByVal WuGong As Integer, ByVal YouGong As Integer)
@@ -520,6 +524,16 @@ Public Class Frm_Calibrate_Load
         HScrollBar6.Value = IndataConfigSync(16)
         ComboBox1.SelectedIndex = IndataConfigSync(17)
         HScrollBar8.Value = Cint16(IndataConfigSync(15))
+        ' In pf mode the stored word is the kVar share too. Outside mode 2 it is loaded in kVAr,
+        ' which leaves the power factor in H7Value, and pf is then chosen as the radio click does.
+        If IndataConfigSync(13) = 1 And ComboBox1.SelectedIndex <> 2 Then
+            RadioButton3.Checked = True
+            HScrollBar7.Value = IndataConfigSync(14)
+            HScrollBar7_ValueChanged(HScrollBar7, EventArgs.Empty)
+            RadioButton4.Checked = True
+            HScrollBar7.Value = Math.Abs(H7Value) * 1000
+            Exit Sub
+        End If
         HScrollBar7.Value = IndataConfigSync(14)
         ' Setting Checked does not raise Click, so RadioButton3_Click does not overwrite
         ' HScrollBar7 here.

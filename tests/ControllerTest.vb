@@ -180,6 +180,13 @@ Public Class ControllerTest
                    load.Button2.PerformClick()
                    Assert.True(Ui.WaitFor(Function() ComCmd.WriteJZData = 0 And JZCSData(28) = 1))
                    Assert.Equal(1US, Reg(1519))
+                   ' In pf units an import beyond the reactive rating is pulled back and stays an import.
+                   ModConfig(262) = 100
+                   ModConfig(263) = 30
+                   load.RadioButton4.Checked = True
+                   load.HScrollBar8.Value = -500
+                   load.HScrollBar7.Value = 200
+                   Assert.InRange(load.HScrollBar8.Value, -499, -1)
                End Sub)
     End Sub
 End Class
