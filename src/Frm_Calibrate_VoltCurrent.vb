@@ -112,6 +112,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             Exit Sub
         End If
         If ACSystem = 1 Then
+            ComCmd.WriteJZData = 2031
         Else
             ComCmd.WriteJZData = 2019
         End If
@@ -138,6 +139,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             Exit Sub
         End If
         If ACSystem = 1 Then
+            ComCmd.WriteJZData = 2031
         Else
             ComCmd.WriteJZData = 2019
         End If
