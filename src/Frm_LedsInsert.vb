@@ -323,11 +323,11 @@ Public Class Frm_LedsInsert
         ' In landscape the paper's height becomes the printable width, and its width becomes the
         ' printable height.
         If PrintDocument1.DefaultPageSettings.Landscape = False Then ' 纵向
-            Printer_Width = (PrintDocument1.DefaultPageSettings.PaperSize.Width - Left_Set_make - PrintDocument1.DefaultPageSettings.Margins.Right) / 3.937
-            Printer_Height = (PrintDocument1.DefaultPageSettings.PaperSize.Height - Top_Set_make - PrintDocument1.DefaultPageSettings.Margins.Bottom) / 3.937
+            Printer_Width = (PrintDocument1.DefaultPageSettings.PaperSize.Width - PrintDocument1.DefaultPageSettings.Margins.Left - PrintDocument1.DefaultPageSettings.Margins.Right) / 3.937
+            Printer_Height = (PrintDocument1.DefaultPageSettings.PaperSize.Height - PrintDocument1.DefaultPageSettings.Margins.Top - PrintDocument1.DefaultPageSettings.Margins.Bottom) / 3.937
         Else ' 横向
-            Printer_Width = (PrintDocument1.DefaultPageSettings.PaperSize.Height - Left_Set_make - PrintDocument1.DefaultPageSettings.Margins.Right) / 3.937
-            Printer_Height = (PrintDocument1.DefaultPageSettings.PaperSize.Width - Top_Set_make - PrintDocument1.DefaultPageSettings.Margins.Bottom) / 3.937
+            Printer_Width = (PrintDocument1.DefaultPageSettings.PaperSize.Height - PrintDocument1.DefaultPageSettings.Margins.Left - PrintDocument1.DefaultPageSettings.Margins.Right) / 3.937
+            Printer_Height = (PrintDocument1.DefaultPageSettings.PaperSize.Width - PrintDocument1.DefaultPageSettings.Margins.Top - PrintDocument1.DefaultPageSettings.Margins.Bottom) / 3.937
         End If
         Dim x5 As Single
         Dim y5 As Single
@@ -394,6 +394,8 @@ Public Class Frm_LedsInsert
             h.DrawString(LED4.Text, LED_Font, LED_F_Color, Fuck5, Top_Set4 + Fuck6)
 
         Next
+        LED_B_Color.Dispose()
+        LED_F_Color.Dispose()
     End Sub
     ''' <summary>
     ''' Fields are written in the order Load reads them. Only LED1's font and colours are stored,
