@@ -104,6 +104,11 @@ L0:
 
     Private Sub Frm模拟显示_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ComCmd.RLCDDisPlay = False
+        TmrDisplay.Enabled = False
+        If G IsNot Nothing Then
+            G.Dispose()
+            G = Nothing
+        End If
     End Sub
 
     Private Sub 模拟显示_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
