@@ -295,8 +295,8 @@ Module HGM6500
                 ConfigFlag = True
                 ' If entry 196 holds the same model code on both sides, the password dialog opens
                 ' only at level 0 or 3, and the write happens only at level 1, 2, 4 or 5. If the
-                ' model has changed, the dialog always opens and the write follows regardless of
-                ' level.
+                ' model has changed, the dialog always opens and the write happens only at the
+                ' same levels.
                 If (ModConfig(196) = 0 And IndataConfig(196) = 0) Or (ModConfig(196) = 1 And IndataConfig(196) = 1) Or (ModConfig(196) = 2 And IndataConfig(196) = 2) Then
                     If OperatePower = 0 Or OperatePower = 3 Then
                         InPW.ShowDialog()
@@ -309,11 +309,13 @@ Module HGM6500
                     End If
                 Else
                     InPW.ShowDialog()
-                    ReadWriteFlag = False
-                    fr.Enabled = False
-                    fr.Enabled = True
+                    If OperatePower = 1 Or OperatePower = 2 Or OperatePower = 4 Or OperatePower = 5 Then
+                        ReadWriteFlag = False
+                        fr.Enabled = False
+                        fr.Enabled = True
 
-                    If WriteConfig() Then MsgBox(Info(info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(info_Text.提示))
+                        If WriteConfig() Then MsgBox(Info(info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(info_Text.提示))
+                    End If
                 End If
 
                 ComCmd.WConfig = False
@@ -472,7 +474,7 @@ Module HGM6500
 
                     Next
                     For i = (tmpData3 + 1) To 200
-                        If Not ReadWriteData(ModAddr, 12, 200 - i + 1, 1, 17) Then Exit For
+                        If Not ReadWriteData(ModAddr, 12, 200 - i + tmpData3 + 1, 1, 17) Then Exit For
                         If EventLogName((InData(0))) = "" Then Exit For
                         EventLog(ii, 0) = EventLogName((InData(0)))
                         EventLog(ii, 1) = "20" & InData(1) & "-" & InData(2) & "-" & InData(3)

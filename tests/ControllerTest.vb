@@ -71,6 +71,12 @@ Public Class ControllerTest
                    m.ToolStripButton8.PerformClick()
                    Assert.True(Ui.WaitFor(Function() Not ComCmd.WConfig And Not ComCmd.RModeConfig, 30000))
                    Assert.NotEqual(IndataConfig(489), Reg(1489))
+                   ' A changed model asks for the password again, and calibrate rights write nothing.
+                   IndataConfig(196) = CUShort((ModConfig(196) + 1) Mod 3)
+                   Enter(PwCal)
+                   m.写入配置WToolStripMenuItem.PerformClick()
+                   Assert.True(Ui.WaitFor(Function() Not ComCmd.WConfig And Not ComCmd.RModeConfig))
+                   Assert.NotEqual(IndataConfig(196), Reg(1196))
                    ModConfig.CopyTo(IndataConfig, 0)
                End Sub)
     End Sub
