@@ -182,7 +182,7 @@ Module Initial_Value
     Public OP_Type_2_E() As String = {"None", "VDO 5 bar", "VDO 10 bar", "Datcon 5 bar", "Datcon 10 bar", "Datcon 7 bar", "Murphy 7 bar", "CMB812", "SGH 10 bar", "Curtis", "SGD 10 bar", "User configured"}
     Public WT_Type_1_E() As String = {"None", "VDO 120 degrees C", "Datcon high", "Datcon low", "Murphy", "Cummins", "SGH 120 degrees C", "Curtis", "SGD 120 degrees C", "Pt100", "User configured"}
     Public WT_Type_2_E() As String = {"None", "VDO 120 degrees C", "Datcon high", "Datcon low", "Murphy", "Cummins", "SGH 120 degrees C", "Curtis", "SGD 120 degrees C", "Pt100", "User configured"}
-    Public FuelLevel_Type_E() As String = {"None", "Digital closed for alarm", "Digital open for alarm", "VDO Ohm range (10-180)", "VDO Tube type (90-0)", "US Ohm range (240-33)", "GM Ohm range (0-90)", "GM Ohm range Ohm range (0-30)", "Ford (73-10)", "NKZR12/24-1-04 Ohm range (100-0)", "User configured"}
+    Public FuelLevel_Type_E() As String = {"None", "VDO Ohm range (10-180)", "VDO Tube type (90-0)", "US Ohm range (240-33)", "GM Ohm range (0-90)", "GM Ohm range Ohm range (0-30)", "Ford (73-10)", "NKZR12/24-1-04 Ohm range (100-0)", "User configured"}
     ''' <summary>
     ''' English counterpart of DInItem with the same 42 positions.
     ''' </summary>
@@ -600,7 +600,7 @@ Module Initial_Value
         Define.ActionType(7) = 0
         Define.ActionType(8) = 3
         Define.ActionType(9) = 3
-        Define.ActionType(10) = 4
+        Define.ActionType(10) = 3
         Define.ActionType(11) = 3
         Define.ActionType(12) = 3
         Define.ActionType(13) = 3
