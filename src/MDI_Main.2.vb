@@ -170,7 +170,7 @@ Loop_1:
     ''' </summary>
     Private Sub 端口UToolStripMenuItem_DropDownItemClicked_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 端口UToolStripMenuItem.DropDownItemClicked
         Dim i As Byte
-        For i = 0 To 端口UToolStripMenuItem.DropDownItems.Count
+        For i = 0 To 端口UToolStripMenuItem.DropDownItems.Count - 1
             If 端口UToolStripMenuItem.DropDownItems(i).Selected Then
                 ToolStripSplitButton1.SelectedIndex = i
                 Exit Sub
@@ -389,6 +389,12 @@ Loop_1:
             帮助HToolStripMenuItem.Text = "帮助(&H)"
             文档CToolStripMenuItem.Text = "文档"
             关于AToolStripMenuItem.Text = "关于"
+            新建NToolStripButton1.ToolTipText = "新建"
+            打开OToolStripButton1.ToolTipText = "打开"
+            保存SToolStripButton1.ToolTipText = "保存"
+            打印PToolStripButton1.ToolTipText = "打印"
+            ToolStripButton9.ToolTipText = "读取配置"
+            ToolStripButton8.ToolTipText = "写入配置"
 
             ToolStripLabel3.Text = "模块地址:"
             ToolStripLabel5.Text = "端口:"
