@@ -183,7 +183,7 @@ Partial Public Class MDI_Main
     End Sub
 
     Private Sub 退出XToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 退出XToolStripMenuItem.Click
-        End
+        Me.Close()
     End Sub
     Private Sub 关于AToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 关于AToolStripMenuItem.Click
         MsgBox(Application.ProductName + vbCr + "V" + Application.ProductVersion, vbInformation, Common.Info(Initial_Value.info_Text.关于))
