@@ -333,7 +333,7 @@ Public Class Frm_LedsInsert
         Dim y5 As Single
         Dim LED_High As Single
         Dim x_p, y_p As Byte
-        Dim Fuck5, Fuck6 As Single  '本标签首行与上边沿的间距
+        Dim Text_Left, Text_Top As Single  '本标签首行与上边沿的间距
         Dim Add_end_number_I2 As UShort
         Dim Add_end_number_K As Byte
         Dim Add_end_number_K2 As Byte
@@ -383,15 +383,15 @@ Public Class Frm_LedsInsert
             ' This converts the font's point size to millimetres at 72 points per inch. For
             ' example, 10 pt gives about 3.53 mm.
             LED_High = (LED_Font.SizeInPoints / 72) * 25.4  '用1寸=25.4毫米
-            Fuck5 = Left_Set2 + x5
+            Text_Left = Left_Set2 + x5
             ' This centres one line of text in the 10 mm window. A 3.53 mm line starts 3.24 mm
             ' below the window top.
-            Fuck6 = (LED_wight - LED_High) / 2 + y5
+            Text_Top = (LED_wight - LED_High) / 2 + y5
 
-            h.DrawString(LED1.Text, LED_Font, LED_F_Color, Fuck5, Top_Set1 + Fuck6)
-            h.DrawString(LED2.Text, LED_Font, LED_F_Color, Fuck5, Top_Set2 + Fuck6)
-            h.DrawString(LED3.Text, LED_Font, LED_F_Color, Fuck5, Top_Set3 + Fuck6)
-            h.DrawString(LED4.Text, LED_Font, LED_F_Color, Fuck5, Top_Set4 + Fuck6)
+            h.DrawString(LED1.Text, LED_Font, LED_F_Color, Text_Left, Top_Set1 + Text_Top)
+            h.DrawString(LED2.Text, LED_Font, LED_F_Color, Text_Left, Top_Set2 + Text_Top)
+            h.DrawString(LED3.Text, LED_Font, LED_F_Color, Text_Left, Top_Set3 + Text_Top)
+            h.DrawString(LED4.Text, LED_Font, LED_F_Color, Text_Left, Top_Set4 + Text_Top)
 
         Next
         LED_B_Color.Dispose()
